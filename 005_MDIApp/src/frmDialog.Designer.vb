@@ -123,7 +123,7 @@
         Me._optChoice_0.Size = New System.Drawing.Size(89, 25)
         Me._optChoice_0.TabIndex = 7
         Me._optChoice_0.TabStop = True
-        Me._optChoice_0.Text = "Coice 1"
+        Me._optChoice_0.Text = "Choice 1"
         '
         'cmdOK
         '

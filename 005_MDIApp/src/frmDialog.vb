@@ -114,8 +114,11 @@ Friend Class frmDialog
         Dim rbSender As RadioButton
         rbSender = DirectCast(sender, RadioButton)
 
-        ' Without a Checked test, switching between the two buttons shows both texts.
-        MsgBox(rbSender.Text)
+        ' CheckedChanged also fires on the button being cleared, so only the newly checked one
+        ' shows its text.
+        If rbSender.Checked Then
+            MsgBox(rbSender.Text)
+        End If
 
     End Sub
 End Class

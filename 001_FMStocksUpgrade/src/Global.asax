@@ -1,0 +1,1 @@
+<%@ Application Inherits="FMStocksUpgrade.Global" Language="C#" %>

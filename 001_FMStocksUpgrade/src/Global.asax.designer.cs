@@ -1,0 +1,18 @@
+namespace FMStocksUpgrade
+{
+    public partial class Global
+    {
+        private System.ComponentModel.IContainer components = null;
+
+        #region Web Form Designer generated code
+        /// <summary>
+        /// Required method for Designer support - do not modify
+        /// the contents of this method with the code editor.
+        /// </summary>
+        private void InitializeComponent()
+        {
+            this.components = new System.ComponentModel.Container();
+        }
+        #endregion
+    }
+}

@@ -1,0 +1,1 @@
+<%@ Application Inherits="FMStocksInline.Global" Language="C#" %>
