@@ -22,7 +22,7 @@ Namespace AxRichTextLib
 
         Public Property SelBold() As Boolean
             Get
-                Return SelectionFont.Bold
+                Return SelectionFont IsNot Nothing AndAlso SelectionFont.Bold
             End Get
             Set(ByVal Value As Boolean)
                 SetSelStyle(System.Drawing.FontStyle.Bold, Value)
@@ -31,7 +31,7 @@ Namespace AxRichTextLib
 
         Public Property SelItalic() As Boolean
             Get
-                Return SelectionFont.Italic
+                Return SelectionFont IsNot Nothing AndAlso SelectionFont.Italic
             End Get
             Set(ByVal Value As Boolean)
                 SetSelStyle(System.Drawing.FontStyle.Italic, Value)
@@ -40,7 +40,7 @@ Namespace AxRichTextLib
 
         Public Property SelUnderline() As Boolean
             Get
-                Return SelectionFont.Underline
+                Return SelectionFont IsNot Nothing AndAlso SelectionFont.Underline
             End Get
             Set(ByVal Value As Boolean)
                 SetSelStyle(System.Drawing.FontStyle.Underline, Value)
@@ -71,7 +71,8 @@ Namespace AxRichTextLib
         End Property
 
         Private Sub SetSelStyle(ByVal style As System.Drawing.FontStyle, ByVal isOn As Boolean)
-            Dim font As System.Drawing.Font = SelectionFont
+            ' A selection of mixed fonts has no SelectionFont, so it takes the control's font.
+            Dim font As System.Drawing.Font = If(SelectionFont, Me.Font)
             If isOn Then
                 SelectionFont = New System.Drawing.Font(font, font.Style Or style)
             Else

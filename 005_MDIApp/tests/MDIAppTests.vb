@@ -101,6 +101,13 @@ Public Class MDIAppTests
             Assert.Equal(tbrUnpressed, main.tbToolBar.Buttons("Italic").Value)
             Assert.Equal(tbrPressed, main.tbToolBar.Buttons("Center").Value)
             Assert.Equal(tbrUnpressed, main.tbToolBar.Buttons("Align Left").Value)
+
+            ' A selection over bold and plain text is not bold, and Bold makes all of it bold.
+            rtfText.Select(0, 5)
+            main.tbToolBar.Buttons("Bold").PerformClick()
+            rtfText.Select(2, 6)
+            main.tbToolBar.Buttons("Bold").PerformClick()
+            Assert.True(rtfText.SelBold)
         Finally
             main.Close()
         End Try
