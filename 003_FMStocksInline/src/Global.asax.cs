@@ -5,9 +5,8 @@
 namespace FMStocksInline {
     public partial class Global : global::System.Web.HttpApplication {
         public Global() {
-            FMStocksInline.Global application = this;
             // Runs the partial class's setup code once per application instance.
-            application.InitializeComponent();
+            this.InitializeComponent();
         }
 
         public void Application_Start(object sender, global::System.EventArgs e) {
