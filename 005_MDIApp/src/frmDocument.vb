@@ -63,11 +63,7 @@ Friend Class frmDocument
     End Sub
 
     Private Sub frmDocument_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' Cancel is a Boolean copied to a Short, so True becomes -1 and converts back to True,
-        ' which writes the caller's Cancel value back unchanged.
-        Dim Cancel As Short = eventArgs.Cancel
         Call g_fMainForm.EnableDocRelatedOptions(True)
-        eventArgs.Cancel = Cancel
     End Sub
 
     ''' <summary>
