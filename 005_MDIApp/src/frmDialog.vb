@@ -86,8 +86,6 @@ Friend Class frmDialog
 		Me.Label1.Text = "MyIntegerProperty (Integer):"
 		
 		Me.WindowState = System.Windows.Forms.FormWindowState.Normal
-		Me.WindowState = System.Windows.Forms.FormWindowState.Normal
-		Me.WindowState = System.Windows.Forms.FormWindowState.Normal
 		
 	End Sub
 	
