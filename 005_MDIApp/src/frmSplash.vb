@@ -14,7 +14,7 @@ Friend Class frmSplash
 	''' </summary>
 	Const SWP_NOMOVE As Short = &H2s
 	Const SWP_NOSIZE As Short = &H1s
-	Const FLAGS As Boolean = SWP_NOMOVE Or SWP_NOSIZE
+	Const FLAGS As Short = SWP_NOMOVE Or SWP_NOSIZE
 	Const HWND_TOPMOST As Short = -1
 
 	''' <summary>
